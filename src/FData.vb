@@ -5,8 +5,9 @@ Imports System.Data.OleDb
 Module FData
 
     ''' <summary>
-    ''' Returns the folder of the running assembly, keeping its trailing backslash, so callers can
-    ''' append a bare file name: "X\Y\juego.exe" gives "X\Y\".
+    ''' Returns the folder of the running assembly, keeping its trailing folder separator ("\" on
+    ''' Windows, "/" under Mono on Linux), so callers can append a bare file name: "X\Y\juego.exe"
+    ''' gives "X\Y\".
     ''' </summary>
     Function app() As String
         'Funcion que nos proporciona la ruta de la aplicacion
@@ -16,10 +17,10 @@ Module FData
         CadenadeEntrada = System.Reflection.Assembly.GetExecutingAssembly().Location
         cont = 1
 
-        ' Each pass moves cont to the next backslash. When none is left, cont holds the position
-        ' of the last one.
+        ' Each pass moves cont to the next folder separator. When none is left, cont holds the
+        ' position of the last one.
         Do
-            Antes = InStr(cont + 1, CadenadeEntrada, "\")
+            Antes = InStr(cont + 1, CadenadeEntrada, System.IO.Path.DirectorySeparatorChar)
             If Antes = 0 Then Exit Do
                 cont = Antes
         Loop

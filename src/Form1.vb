@@ -329,6 +329,7 @@ Public Class Form1
         EX = 100
         EY = 0
         P = 0
+        Puntos.Text = Format(P, "000")
         Label2.Visible = False
         Timer2.Enabled = True
         Timer1.Enabled = True
