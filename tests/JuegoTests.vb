@@ -174,7 +174,6 @@ Public Class JuegoTests
     <Fact>
     Sub GameOver_AlienOnShipOrAtBottom()
         Using f = Abre(Tabla())
-            Dim A As PictureBox() = Campo(f, "A")
             Pon(f, "EX", 100)
             Pon(f, "EY", f.Nave.Top - 30)
             Lanza(f, "OnMouseMove", Raton(158, 200))
