@@ -404,7 +404,7 @@ Public Class Form1
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
-        Dim ele As New electron4
-        ele.Show()
+        Dim Acerca As New AcercaDe
+        Acerca.Show()
     End Sub
 End Class

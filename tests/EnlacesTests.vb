@@ -5,7 +5,7 @@ Public Class EnlacesTests
     Sub About_OpensFromMenuAndItsLinksOpenTheirPages()
         Using f = Abre()
             f.MenuItem4.PerformClick()
-            Using acerca = Application.OpenForms.OfType(Of electron4)().Single()
+            Using acerca = Application.OpenForms.OfType(Of AcercaDe)().Single()
                 Assert.True(acerca.Visible)
                 Assert.Equal("http://www.pribetra.net/freeware/matamarcianos.aspx",
                              Abierto(Sub() Lanza(acerca.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(acerca.LinkLabel1.Links(0)))))

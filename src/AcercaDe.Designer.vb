@@ -1,4 +1,4 @@
-Partial Public Class electron4
+Partial Public Class AcercaDe
     Inherits System.Windows.Forms.Form
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
@@ -108,7 +108,7 @@ Partial Public Class electron4
         Me.Label6.TabIndex = 7
         Me.Label6.Text = "Este programa fue realizado en 2 días."
         '
-        'electron4
+        'AcercaDe
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.White
@@ -121,7 +121,7 @@ Partial Public Class electron4
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
-        Me.Name = "electron4"
+        Me.Name = "AcercaDe"
         Me.Text = "PRIBETRA.NET"
         Me.ResumeLayout(False)
 

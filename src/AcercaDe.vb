@@ -1,4 +1,4 @@
-Partial Public Class electron4
+Partial Public Class AcercaDe
 
     Public Sub New()
         MyBase.New()
