@@ -34,7 +34,7 @@ Public Class Form1
 #Region "   Form1_Load"
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim Cont, Fila As Integer
+        Dim Fila As Integer
         Dim txt As String
 
         IX = 2 : IY = 10
