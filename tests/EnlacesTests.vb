@@ -1,4 +1,4 @@
-''' <summary>Jobs 8 and 9: the about window's links and the brand label.</summary>
+''' <summary>The about window's links and the brand label.</summary>
 Public Class EnlacesTests
 
     <Fact>

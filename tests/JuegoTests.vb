@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 to 5 and 7: start, move, fire and score, the fleet, game over and a new game.</summary>
+''' <summary>The game: start, move, fire and score, the fleet, game over and a new game.</summary>
 Public Class JuegoTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Job 6: the records table (TablaPuntos) and its file, Takud.jtg, beside the program.</summary>
+''' <summary>The records table (TablaPuntos) and its file, Takud.jtg, beside the program.</summary>
 Public Class RecordsTests
 
     Function Guardado() As String()
